@@ -2,6 +2,9 @@ Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 
+' The forms share one display connection, which is not safe for two tests at once.
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Each test runs on a thread of its own, where the program's default form instances (My.Forms)
 ''' are new, as they are at the program's start.
@@ -14,6 +17,10 @@ Public Module Harness
                                          body()
                                      Catch ex As Exception
                                          failure = ExceptionDispatchInfo.Capture(ex)
+                                     Finally
+                                         For Each f In Application.OpenForms.Cast(Of Form).ToList()
+                                             f.Dispose()
+                                         Next
                                      End Try
                                  End Sub)
         thread.SetApartmentState(ApartmentState.STA)
@@ -22,17 +29,32 @@ Public Module Harness
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
+    ''' <summary>A new empty folder under the temporary folder.</summary>
+    Public Function NewFolder() As String
+        Return IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+    End Function
+
+    ''' <summary>Writes a file of the given size, and the folders it lies in.</summary>
+    Public Function MakeFile(ByVal folder As String, ByVal name As String, Optional ByVal size As Integer = 1) As String
+        Dim file = IO.Path.Combine(folder, name)
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(file))
+        IO.File.WriteAllText(file, New String("x"c, size))
+        Return file
+    End Function
+
     ''' <summary>A control of the form by its name, private ones too.</summary>
     Public Function Find(Of T As Control)(ByVal form As Form, ByVal name As String) As T
         Return CType(form.Controls.Find(name, True).Single(), T)
     End Function
 
-    ''' <summary>Lets the window work until the condition holds, for 60 seconds at most.</summary>
+    ''' <summary>
+    ''' Waits until the condition holds, for 60 seconds at most, without painting: the scan's thread
+    ''' paints the window itself meanwhile.
+    ''' </summary>
     Public Sub WaitFor(ByVal condition As Func(Of Boolean))
         Dim limit = DateTime.Now.AddSeconds(60)
         Do Until condition()
             If DateTime.Now > limit Then Throw New TimeoutException()
-            Application.DoEvents()
             Thread.Sleep(20)
         Loop
     End Sub
@@ -50,15 +72,16 @@ Public Class Modals
     Public ReadOnly Seen As New List(Of String)
     Private WithEvents timer As New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
 
-    Public Sub Answer(ByVal action As Action(Of Form))
-        answers.Enqueue(action)
+    Public Sub Answer(Of T As Form)(ByVal action As Action(Of T))
+        answers.Enqueue(Sub(f) action(CType(f, T)))
     End Sub
 
     Private Sub Tick() Handles timer.Tick
-        handled.RemoveAll(Function(f) Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Modal AndAlso f.Visible AndAlso Not handled.Contains(f) Then
                 handled.Add(f)
+                ' A dialog may be shown again: it is new then.
+                AddHandler f.VisibleChanged, Sub() handled.Remove(f)
                 Dim message = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Seen.Add(If(message Is Nothing, f.Text, CStr(message.GetValue(f))))
                 Dim action As Action(Of Form) = If(answers.Count > 0, answers.Dequeue(), Sub(w) w.Close())

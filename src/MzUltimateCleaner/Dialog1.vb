@@ -72,11 +72,11 @@ Public Class Dialog1
         Try
             ' Any failure here, such as a missing file, is ignored, since CreateText below writes
             ' the file afresh.
-            My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.CurrentDirectory & "\ftofind.mzc")
+            My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\ftofind.mzc")
         Catch
         End Try
 
-        Using sw As StreamWriter = File.CreateText(My.Computer.FileSystem.CurrentDirectory & "\ftofind.mzc")
+        Using sw As StreamWriter = File.CreateText(Application.StartupPath & "\ftofind.mzc")
             For i As Integer = 0 To KryptonListBox1.Items.Count - 1
                 sw.WriteLine(KryptonListBox1.Items.Item(i))
             Next

@@ -143,6 +143,9 @@ Public Class Form1
                 KryptonLabel3.Text = scan_txts(2) & " " & folder
                 KryptonLabel3.Refresh()
                 For Each file In My.Computer.FileSystem.GetFiles(folder, FileIO.SearchOption.SearchAllSubDirectories)
+                    ' Under Mono, On Error Resume Next also catches the abort of Stop Scan, again and
+                    ' again, so the scan ends here by itself.
+                    If (Thread.CurrentThread.ThreadState And ThreadState.AbortRequested) <> 0 Then Exit Sub
                     For Each ex1 In files_to_be_deleted
                         If file.EndsWith(ex1) = True Then
                             Add_Item(file)
@@ -161,7 +164,7 @@ Public Class Form1
             Next
         Next
         Cursor = Cursors.Arrow
-        KryptonButton1.Text = scan_modes(1)
+        KryptonButton1.Text = scan_modes(2)
         ScanPanel.Visible = False
         StartPanel.Visible = False
         ResultsPanel.Visible = True
@@ -221,8 +224,9 @@ Public Class Form1
          fmain_tmps(3), "*.*", FileIO.SearchOption.SearchAllSubDirectories, _
          2, 0, "files")
 
-        ' Remove(3) keeps the drive root, so "C:\Windows\system32" gives "C:\MSOCache".
-        Fast_Scan_Functions(Environment.SystemDirectory.Remove(3) & "MSOCache", _
+        ' Left(…, 3) keeps the drive root, so "C:\Windows\system32" gives "C:\MSOCache"; where there is
+        ' no system folder (Mono) it gives "", and the folder is then "MSOCache".
+        Fast_Scan_Functions(Strings.Left(Environment.SystemDirectory, 3) & "MSOCache", _
         fmain_tmps(4), "*.*", FileIO.SearchOption.SearchAllSubDirectories, _
         3, 1, "all")
 
