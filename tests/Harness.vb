@@ -24,8 +24,9 @@ Public Module Harness
                                      End Try
                                  End Sub)
         thread.SetApartmentState(ApartmentState.STA)
+        thread.IsBackground = True
         thread.Start()
-        thread.Join()
+        If Not thread.Join(120000) Then Throw New TimeoutException()
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
@@ -70,6 +71,7 @@ Public Class Modals
     Private ReadOnly answers As New Queue(Of Action(Of Form))
     Private ReadOnly handled As New List(Of Form)
     Public ReadOnly Seen As New List(Of String)
+    Private failure As ExceptionDispatchInfo
     Private WithEvents timer As New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
 
     Public Sub Answer(Of T As Form)(ByVal action As Action(Of T))
@@ -86,12 +88,20 @@ Public Class Modals
                 Seen.Add(If(message Is Nothing, f.Text, CStr(message.GetValue(f))))
                 Dim action As Action(Of Form) = If(answers.Count > 0, answers.Dequeue(), Sub(w) w.Close())
                 ' Run after this tick, so that a window the answer opens is answered too.
-                f.BeginInvoke(action, f)
+                f.BeginInvoke(Sub()
+                                  Try
+                                      action(f)
+                                  Catch ex As Exception
+                                      failure = ExceptionDispatchInfo.Capture(ex)
+                                      f.Close()
+                                  End Try
+                              End Sub)
             End If
         Next
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         timer.Dispose()
+        If failure IsNot Nothing Then failure.Throw()
     End Sub
 End Class

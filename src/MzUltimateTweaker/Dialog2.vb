@@ -17,7 +17,7 @@ Public Class Dialog2
             For Each folder_ As String In My.Computer.FileSystem.GetDirectories(applicationData & "\Mozilla\Firefox\Profiles", FileIO.SearchOption.SearchAllSubDirectories, "Cache")
                 For Each file As String In My.Computer.FileSystem.GetFiles(folder_, FileIO.SearchOption.SearchTopLevelOnly, "*.*")
                     Try
-                        My.Computer.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                        FileIO.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
                     Catch : End Try
                 Next
             Next
@@ -27,21 +27,21 @@ Public Class Dialog2
         Try
             ' There is no per-file Try here, so the first file that fails to delete ends the loop.
             For Each file As String In My.Computer.FileSystem.GetFiles(applicationData & "\Mozilla", FileIO.SearchOption.SearchAllSubDirectories, "history.dat")
-                My.Computer.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                FileIO.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
             Next
         Catch : End Try
     End Sub
     Private Sub MozillaForm()
         Try
             For Each file As String In My.Computer.FileSystem.GetFiles(applicationData & "\Mozilla", FileIO.SearchOption.SearchAllSubDirectories, "formhistory")
-                My.Computer.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                FileIO.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
             Next
         Catch : End Try
     End Sub
     Private Sub MozillaCookies()
         Try
             For Each file As String In My.Computer.FileSystem.GetFiles(applicationData & "\Mozilla", FileIO.SearchOption.SearchAllSubDirectories, "cookies")
-                My.Computer.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                FileIO.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
             Next
         Catch : End Try
     End Sub
@@ -84,15 +84,16 @@ Public Class Dialog2
         Try
             For Each filename As String In My.Computer.FileSystem.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.Recent), FileIO.SearchOption.SearchTopLevelOnly, "*.*")
                 Try
-                    My.Computer.FileSystem.DeleteFile(filename, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                    FileIO.FileSystem.DeleteFile(filename, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
                 Catch : End Try
             Next
         Catch : End Try
     End Sub
     Private Sub Dialog2_Load() Handles MyBase.Load
         ListView1.BringToFront()
-        ' Remove(3) keeps only the drive root, e.g. "C:\Windows\system32" becomes "C:\".
-        systemDirectory = Environment.GetFolderPath(Environment.SpecialFolder.System).Remove(3)
+        ' Left(…, 3) keeps only the drive root, e.g. "C:\Windows\system32" becomes "C:\"; where there is
+        ' no system folder (Mono) it gives "".
+        systemDirectory = Strings.Left(Environment.GetFolderPath(Environment.SpecialFolder.System), 3)
         applicationData = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
     End Sub
     Private Sub KryptonButton1_Click() Handles KryptonButton1.Click
@@ -207,10 +208,10 @@ Public Class Dialog2
             Application.DoEvents()
             KryptonLabel3.Refresh()
             ProgressBar1.PerformStep()
-            ' Both values are Nothing, so the handle is 0 and no root path is given, which applies
-            ' to the recycle bins of all drives. The return code is not checked.
+            ' The handle is 0 and the root path is empty, which applies to the recycle bins of all
+            ' drives (Mono cannot hand a Nothing string to a Declare). The return code is not checked.
             Dim ownerHandle As Integer = Nothing
-            Dim rootPath As String = Nothing
+            Dim rootPath As String = ""
             SHEmptyRecycleBin(ownerHandle, rootPath, 1)
         End If
 
