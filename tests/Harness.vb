@@ -10,6 +10,9 @@ Imports System.Threading
 ''' are new, as they are at the program's start.
 ''' </summary>
 Public Module Harness
+    Private Declare Function dup Lib "libc" (ByVal fd As Integer) As Integer
+    Private Declare Function dup2 Lib "libc" (ByVal fd As Integer, ByVal fd2 As Integer) As Integer
+
     Public Sub OnUIThread(ByVal body As Action)
         Dim failure As ExceptionDispatchInfo = Nothing
         Dim thread As New Thread(Sub()
@@ -29,6 +32,21 @@ Public Module Harness
         If Not thread.Join(120000) Then Throw New TimeoutException()
         If failure IsNot Nothing Then failure.Throw()
     End Sub
+
+    ''' <summary>What the programs that the action starts write on standard output.</summary>
+    Public Function OutputOf(ByVal action As Action) As String
+        Dim file = IO.Path.GetTempFileName()
+        Dim saved = dup(1)
+        Using capture As New IO.FileStream(file, IO.FileMode.Create)
+            dup2(capture.SafeFileHandle.DangerousGetHandle().ToInt32(), 1)
+            Try
+                action()
+            Finally
+                dup2(saved, 1)
+            End Try
+        End Using
+        Return IO.File.ReadAllText(file)
+    End Function
 
     ''' <summary>A new empty folder under the temporary folder.</summary>
     Public Function NewFolder() As String

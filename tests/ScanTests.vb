@@ -3,7 +3,7 @@ Imports Xunit
 
 Public Class ScanTests
     ''' <summary>Scans the test's folder as if it were the one checked drive, searching its subfolders.</summary>
-    Private Shared Sub DeepScan(ByVal main As MzUltimateCleaner.Form1, ByVal root As String)
+    Friend Shared Sub DeepScan(ByVal main As MzUltimateCleaner.Form1, ByVal root As String)
         main.ListView1.Items(0).SubItems(4).Text = root
         main.KryptonCheckBox2.Checked = False
         Dim scan = Find(Of Button)(main, "KryptonButton1")
@@ -73,6 +73,7 @@ Public Class ScanTests
                     Assert.InRange(found, 1, 2999)
                 End Using
             End Sub)
+        Directory.Delete(root, True)
     End Sub
 
     <Fact>

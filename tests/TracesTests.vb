@@ -22,9 +22,9 @@ Public Class TracesTests
     End Function
 
     ''' <summary>Clicks Traces, ticks the items that the test names (by position) and cleans.</summary>
-    Private Shared Function CleanTraces(ByVal ticked As Func(Of Integer, Boolean)) As List(Of String)
+    Private Shared Function CleanTraces(ByVal ticked As Func(Of Integer, Boolean), Optional ByRef output As String = Nothing) As List(Of String)
         Dim seen As List(Of String) = Nothing
-        OnUIThread(
+        output = OutputOf(Sub() OnUIThread(
             Sub()
                 Using modals As New Modals
                     Dim main = My.Forms.MzUltimateCleaner_Form1
@@ -40,15 +40,19 @@ Public Class TracesTests
                     Assert.Equal("Clean selected traces now", My.Forms.Dialog2.KryptonButton1.Text)
                     seen = modals.Seen
                 End Using
-            End Sub)
+            End Sub))
         Return seen
     End Function
 
     <Fact>
     Public Sub CleaningEveryTraceRemovesThemAll()
         Dim traces = MakeTraces(NewFolder())
-        Dim seen = CleanTraces(Function(i) True)
+        Dim output As String = Nothing
+        Dim seen = CleanTraces(Function(i) True, output)
         Assert.Equal({"Clean traces", "Traces cleaned successfully!"}, seen)
+        Assert.Equal({"RunDll32.exe InetCpl.cpl,ClearMyTracksByProcess 8", "RunDll32.exe InetCpl.cpl,ClearMyTracksByProcess 2",
+                      "RunDll32.exe InetCpl.cpl,ClearMyTracksByProcess 1", "RunDll32.exe InetCpl.cpl,ClearMyTracksByProcess 16",
+                      "RunDll32.exe InetCpl.cpl,ClearMyTracksByProcess 32", "ipconfig /flushdns"}, output.Split({vbLf}, StringSplitOptions.None).Where(Function(l) l.StartsWith("RunDll32") OrElse l.StartsWith("ipconfig")))
         Assert.All(traces.Values, Sub(f) Assert.False(File.Exists(f), f))
         Assert.Null(Registry.LocalMachine.OpenSubKey(PlayerKey & "\RecentFileList"))
     End Sub
