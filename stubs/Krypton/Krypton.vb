@@ -113,6 +113,10 @@ End Class
 
 Public Class KryptonLabel
     Inherits Label
+    ' The forms set AutoSize to False where they want a fixed size, so True is the default.
+    Public Sub New()
+        AutoSize = True
+    End Sub
     Public ReadOnly Property Values As New ContentValues(Me)
     Public Property LabelStyle As LabelStyle
 End Class
@@ -124,6 +128,9 @@ End Class
 
 Public Class KryptonLinkLabel
     Inherits LinkLabel
+    Public Sub New()
+        AutoSize = True
+    End Sub
     Public ReadOnly Property Values As New ContentValues(Me)
     Public Property LabelStyle As LabelStyle
 End Class
@@ -140,11 +147,17 @@ End Class
 
 Public Class KryptonCheckBox
     Inherits CheckBox
+    Public Sub New()
+        AutoSize = True
+    End Sub
     Public ReadOnly Property Values As New ContentValues(Me)
 End Class
 
 Public Class KryptonRadioButton
     Inherits RadioButton
+    Public Sub New()
+        AutoSize = True
+    End Sub
     Public ReadOnly Property Values As New ContentValues(Me)
 End Class
 
