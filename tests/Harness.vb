@@ -66,6 +66,17 @@ Public Module Harness
         Return CType(form.Controls.Find(name, True).Single(), T)
     End Function
 
+    ''' <summary>Runs the body as OnUIThread does, with the main window shown and its modal windows answered.</summary>
+    Public Sub WithMainWindow(ByVal body As Action(Of MzUltimateCleaner.Form1, Modals))
+        OnUIThread(Sub()
+                       Using modals As New Modals
+                           Dim main = My.Forms.MzUltimateCleaner_Form1
+                           main.Show()
+                           body(main, modals)
+                       End Using
+                   End Sub)
+    End Sub
+
     ''' <summary>
     ''' Waits until the condition holds, for 60 seconds at most, without painting: the scan's thread
     ''' paints the window itself meanwhile.

@@ -15,31 +15,25 @@ Public Class OptionsTests
                           .Replace(">Files to find:<", ">Suffixes:<").Replace(">Clean traces<", ">Wipe traces<"))
         File.WriteAllText(Language("Two"), english.Replace("</MzUltimateTools>", "<MzUltimateCleaner /></MzUltimateTools>"))
         Try
-            OnUIThread(
-                Sub()
-                    Using modals As New Modals
-                        Dim main = My.Forms.MzUltimateCleaner_Form1
-                        main.Show()
-                        ScanTests.DeepScan(main, NewFolder())
-                        main.KryptonButton3.PerformClick()
-                        Dim languages = main.LanguageToolStripMenuItem.DropDownItems.Cast(Of ToolStripMenuItem)
-                        ' A file with two program nodes is not a language.
-                        Assert.Equal({"English", "Test"}, languages.Select(Function(i) i.Text).OrderBy(Function(n) n))
-                        Assert.Equal({"English"}, languages.Where(Function(i) i.Checked).Select(Function(i) i.Text))
-                        languages.Single(Function(i) i.Text = "Test").PerformClick()
-                        Assert.Equal("Test", My.Computer.Registry.GetValue(ToolsKey, "MzUltimateCleaner_Language", ""))
-                        Assert.Equal({"Begin", "Settings", "Suffixes:", "Wipe traces"},
-                                     {Find(Of Button)(main, "KryptonButton1").Text, main.KryptonButton3.Text, My.Forms.MzUltimateCleaner_Dialog1.KryptonLabel1.Text, My.Forms.Dialog2.Text})
-                        Assert.True(Find(Of Control)(main, "StartPanel").Visible)
-                        main.KryptonButton3.PerformClick()
-                        Assert.True(main.LanguageToolStripMenuItem.DropDownItems.Cast(Of ToolStripMenuItem).Single(Function(i) i.Text = "Test").Checked)
-                    End Using
+            WithMainWindow(
+                Sub(main, modals)
+                    ScanTests.DeepScan(main, NewFolder())
+                    main.KryptonButton3.PerformClick()
+                    Dim languages = main.LanguageToolStripMenuItem.DropDownItems.Cast(Of ToolStripMenuItem)
+                    ' A file with two program nodes is not a language.
+                    Assert.Equal({"English", "Test"}, languages.Select(Function(i) i.Text).OrderBy(Function(n) n))
+                    Assert.Equal({"English"}, languages.Where(Function(i) i.Checked).Select(Function(i) i.Text))
+                    languages.Single(Function(i) i.Text = "Test").PerformClick()
+                    Assert.Equal("Test", My.Computer.Registry.GetValue(ToolsKey, "MzUltimateCleaner_Language", ""))
+                    Assert.Equal({"Begin", "Settings", "Suffixes:", "Wipe traces"},
+                                 {Find(Of Button)(main, "KryptonButton1").Text, main.KryptonButton3.Text, My.Forms.MzUltimateCleaner_Dialog1.KryptonLabel1.Text, My.Forms.Dialog2.Text})
+                    Assert.True(Find(Of Control)(main, "StartPanel").Visible)
+                    main.KryptonButton3.PerformClick()
+                    Assert.True(main.LanguageToolStripMenuItem.DropDownItems.Cast(Of ToolStripMenuItem).Single(Function(i) i.Text = "Test").Checked)
                 End Sub)
             ' The next start loads the saved language.
-            OnUIThread(
-                Sub()
-                    Dim main = My.Forms.MzUltimateCleaner_Form1
-                    main.Show()
+            WithMainWindow(
+                Sub(main, modals)
                     Assert.Equal("Begin", Find(Of Button)(main, "KryptonButton1").Text)
                 End Sub)
         Finally
@@ -54,14 +48,10 @@ Public Class OptionsTests
         File.WriteAllText(Language("Broken"), "<MzUltimateTools><MzUltimateCleaner><about>")
         My.Computer.Registry.SetValue(ToolsKey, "MzUltimateCleaner_Language", "Broken")
         Try
-            OnUIThread(
-                Sub()
-                    Using modals As New Modals
-                        Dim main = My.Forms.MzUltimateCleaner_Form1
-                        main.Show()
-                        Assert.Equal({"An error has occurred, while loading the language file. The default language file (English) will be loaded."}, modals.Seen)
-                        Assert.Equal("Start Scan", Find(Of Button)(main, "KryptonButton1").Text)
-                    End Using
+            WithMainWindow(
+                Sub(main, modals)
+                    Assert.Equal({"An error has occurred, while loading the language file. The default language file (English) will be loaded."}, modals.Seen)
+                    Assert.Equal("Start Scan", Find(Of Button)(main, "KryptonButton1").Text)
                 End Sub)
         Finally
             File.Delete(Language("Broken"))
@@ -72,10 +62,8 @@ Public Class OptionsTests
     <Fact>
     Public Sub ChoosingAThemeSavesAndAppliesItAndTheMenuTicksIt()
         Try
-            OnUIThread(
-                Sub()
-                    Dim main = My.Forms.MzUltimateCleaner_Form1
-                    main.Show()
+            WithMainWindow(
+                Sub(main, modals)
                     main.SparkleOrangeToolStripMenuItem.PerformClick()
                     Assert.Equal("Sparkle - Orange", My.Computer.Registry.GetValue(ToolsKey, "MzUltimateCleaner_Theme", ""))
                     Assert.Equal(ComponentFactory.Krypton.Toolkit.PaletteModeManager.SparkleOrange, main.KryptonManager1.GlobalPaletteMode)
@@ -84,10 +72,8 @@ Public Class OptionsTests
                     main.KryptonManager1.GlobalPaletteMode = ComponentFactory.Krypton.Toolkit.PaletteModeManager.ProfessionalSystem
                 End Sub)
             ' The next start applies the saved theme.
-            OnUIThread(
-                Sub()
-                    Dim main = My.Forms.MzUltimateCleaner_Form1
-                    main.Show()
+            WithMainWindow(
+                Sub(main, modals)
                     Assert.Equal(ComponentFactory.Krypton.Toolkit.PaletteModeManager.SparkleOrange, main.KryptonManager1.GlobalPaletteMode)
                 End Sub)
         Finally
@@ -98,10 +84,8 @@ Public Class OptionsTests
     <Fact>
     Public Sub CheckForUpdatesRunsTheUpdaterWithTheProductAndLanguage()
         Dim output = OutputOf(
-            Sub() OnUIThread(
-                Sub()
-                    Dim main = My.Forms.MzUltimateCleaner_Form1
-                    main.Show()
+            Sub() WithMainWindow(
+                Sub(main, modals)
                     main.CheckForUpdatesToolStripMenuItem.PerformClick()
                 End Sub))
         Dim report = output.Split({vbLf}, StringSplitOptions.None).Single(Function(l) l.StartsWith("MzUltimateToolsUpdater.exe"))
@@ -111,43 +95,31 @@ Public Class OptionsTests
 
     <Fact>
     Public Sub TheAboutLinkAndMenuItemOpenTheAboutBox()
-        OnUIThread(
-            Sub()
-                Using modals As New Modals
-                    Dim main = My.Forms.MzUltimateCleaner_Form1
-                    main.Show()
-                    Dim texts As New List(Of String)
-                    For i = 1 To 2
-                        modals.Answer(Of MzUltimateCleaner.About)(
-                            Sub(about)
-                                texts.Add(about.KryptonLabel1.Text & " " & about.KryptonLabel2.Text)
-                                about.KryptonButton1.PerformClick()
-                            End Sub)
-                    Next
-                    GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-                        .Invoke(main.KryptonLinkLabel1, {New LinkLabelLinkClickedEventArgs(main.KryptonLinkLabel1.Links(0))})
-                    main.AboutToolStripMenuItem.PerformClick()
-                    Assert.Equal({"About", "About"}, modals.Seen)
-                    Dim version = GetType(MzUltimateCleaner.About).Assembly.GetName().Version
-                    Assert.Equal({"Gartalin Ultimate Cleaner Version " & version.ToString, "Gartalin Ultimate Cleaner Version " & version.ToString}, texts)
-                End Using
+        WithMainWindow(
+            Sub(main, modals)
+                Dim texts As New List(Of String)
+                For i = 1 To 2
+                    modals.Answer(Of MzUltimateCleaner.About)(
+                        Sub(about)
+                            texts.Add(about.KryptonLabel1.Text & " " & about.KryptonLabel2.Text)
+                            about.KryptonButton1.PerformClick()
+                        End Sub)
+                Next
+                GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                    .Invoke(main.KryptonLinkLabel1, {New LinkLabelLinkClickedEventArgs(main.KryptonLinkLabel1.Links(0))})
+                main.AboutToolStripMenuItem.PerformClick()
+                Assert.Equal({"About", "About"}, modals.Seen)
+                Dim version = GetType(MzUltimateCleaner.About).Assembly.GetName().Version
+                Assert.Equal({"Gartalin Ultimate Cleaner Version " & version.ToString, "Gartalin Ultimate Cleaner Version " & version.ToString}, texts)
             End Sub)
     End Sub
 
     <Fact>
     Public Sub CloseAndExitCloseTheMainWindowAlsoDuringADeepScan()
-        Dim root = NewFolder()
-        For i = 1 To 3000
-            MakeFile(root, "f" & (i Mod 30) & "/" & i & ".tmp")
-        Next
-        OnUIThread(
-            Sub()
-                Dim main = My.Forms.MzUltimateCleaner_Form1
-                main.Show()
-                main.ListView1.Items(0).SubItems(4).Text = root
-                main.KryptonCheckBox2.Checked = False
-                Find(Of Button)(main, "KryptonButton1").PerformClick()
-                WaitFor(Function() main.ListView2.Items.Count > 0)
+        Dim root = ""
+        WithMainWindow(
+            Sub(main, modals)
+                root = ScanTests.StartLongDeepScan(main)
                 Dim scan = CType(GetType(MzUltimateCleaner.Form1).GetField("Thr", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(main), Threading.Thread)
                 Find(Of Button)(main, "KryptonButton2").PerformClick()
                 Assert.True(main.IsDisposed)

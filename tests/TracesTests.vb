@@ -24,22 +24,18 @@ Public Class TracesTests
     ''' <summary>Clicks Traces, ticks the items that the test names (by position) and cleans.</summary>
     Private Shared Function CleanTraces(ByVal ticked As Func(Of Integer, Boolean), Optional ByRef output As String = Nothing) As List(Of String)
         Dim seen As List(Of String) = Nothing
-        output = OutputOf(Sub() OnUIThread(
-            Sub()
-                Using modals As New Modals
-                    Dim main = My.Forms.MzUltimateCleaner_Form1
-                    main.Show()
-                    modals.Answer(Of MzUltimateTweaker.Dialog2)(
-                        Sub(traces)
-                            For Each item As ListViewItem In traces.ListView1.Items
-                                item.Checked = ticked(item.Index)
-                            Next
-                            traces.KryptonButton1.PerformClick()
-                        End Sub)
-                    main.KryptonButton10.PerformClick()
-                    Assert.Equal("Clean selected traces now", My.Forms.Dialog2.KryptonButton1.Text)
-                    seen = modals.Seen
-                End Using
+        output = OutputOf(Sub() WithMainWindow(
+            Sub(main, modals)
+                modals.Answer(Of MzUltimateTweaker.Dialog2)(
+                    Sub(traces)
+                        For Each item As ListViewItem In traces.ListView1.Items
+                            item.Checked = ticked(item.Index)
+                        Next
+                        traces.KryptonButton1.PerformClick()
+                    End Sub)
+                main.KryptonButton10.PerformClick()
+                Assert.Equal("Clean selected traces now", My.Forms.Dialog2.KryptonButton1.Text)
+                seen = modals.Seen
             End Sub))
         Return seen
     End Function
