@@ -89,8 +89,7 @@ Public Class OptionsTests
                     main.CheckForUpdatesToolStripMenuItem.PerformClick()
                 End Sub))
         Dim report = output.Split({vbLf}, StringSplitOptions.None).Single(Function(l) l.StartsWith("MzUltimateToolsUpdater.exe"))
-        Assert.StartsWith("MzUltimateToolsUpdater.exe -Gartalin Ultimate Cleaner -1.0.0", report)
-        Assert.EndsWith(" -English", report)
+        Assert.Equal("MzUltimateToolsUpdater.exe -Gartalin Ultimate Cleaner -1.0.0 -English", report)
     End Sub
 
     <Fact>
