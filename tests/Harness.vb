@@ -78,13 +78,14 @@ Public Module Harness
     End Sub
 
     ''' <summary>
-    ''' Waits until the condition holds, for 60 seconds at most, without painting: the scan's thread
-    ''' paints the window itself meanwhile.
+    ''' Waits until the condition holds, for 60 seconds at most, handling the window's messages
+    ''' meanwhile: the scan's thread hands its changes to the window through them.
     ''' </summary>
     Public Sub WaitFor(ByVal condition As Func(Of Boolean))
         Dim limit = DateTime.Now.AddSeconds(60)
         Do Until condition()
             If DateTime.Now > limit Then Throw New TimeoutException()
+            Application.DoEvents()
             Thread.Sleep(20)
         Loop
     End Sub

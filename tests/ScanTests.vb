@@ -46,7 +46,11 @@ Public Class ScanTests
         MakeFile(root, "top.tmp")
         WithMainWindow(
             Sub(main, modals)
+                ' The scan's thread hands each change to a control to the window's thread.
+                Dim offThread = False
+                AddHandler main.KryptonLabel9.TextChanged, Sub() offThread = offThread Or main.KryptonLabel9.InvokeRequired
                 DeepScan(main, root)
+                Assert.False(offThread)
                 ' Files right in the drive's root are not searched, only its folders.
                 Assert.Equal({"one.tmp", "two.bak"}, Names(main.ListView2))
                 Dim one = main.ListView2.FindItemWithText("one.tmp")
@@ -78,7 +82,7 @@ Public Class ScanTests
     End Sub
 
     <Fact>
-    Public Sub QuickScanListsEachPlaceWithMoreThanOneMatchInItsGroup()
+    Public Sub QuickScanListsEachPlaceWithAMatchInItsGroup()
         Dim root = NewFolder()
         PointPlacesAt(root)
         MakeFile(root, "win/Temp/a.log") : MakeFile(root, "win/Temp/sub/b.log")
@@ -91,8 +95,8 @@ Public Class ScanTests
                 Assert.Equal("New Scan", Find(Of Button)(main, "KryptonButton1").Text)
                 Assert.True(main.ListView3.Visible)
                 Dim rows = main.ListView3.Items.Cast(Of ListViewItem).Where(Function(i) i.SubItems(3).Text.StartsWith(root)).ToDictionary(Function(i) i.Text)
-                ' The minidump folder holds one match only, so it has no row.
-                Assert.Equal({"Mozilla Firefox Temporary Files", "Prefetch Files", "Windows Temporary Files"}, rows.Keys.OrderBy(Function(n) n))
+                Assert.Equal({"Mozilla Firefox Temporary Files", "Prefetch Files", "Windows Dump Files", "Windows Temporary Files"}, rows.Keys.OrderBy(Function(n) n))
+                Assert.Equal("1", rows("Windows Dump Files").SubItems(1).Text)
                 Assert.Equal({"2", "1"}, {rows("Prefetch Files").SubItems(1).Text, rows("Prefetch Files").SubItems(2).Text})
                 Assert.Equal("Advance Cleaning", rows("Prefetch Files").Group.Header)
                 Assert.False(rows("Prefetch Files").Checked)
@@ -142,7 +146,7 @@ Public Class ScanTests
     Public Sub DeleteSelectedDeletesWhatTheTickedQuickScanRowsMatch()
         Dim root = NewFolder()
         PointPlacesAt(root)
-        Dim temps = {MakeFile(root, "win/Temp/a.log"), MakeFile(root, "win/Temp/sub/b.log")}
+        Dim temps = {MakeFile(root, "win/Temp/a.log"), MakeFile(root, "win/Temp/sub/deep/b.log")}
         Dim prefetch = {MakeFile(root, "win/Prefetch/a.pf"), MakeFile(root, "win/Prefetch/b.pf")}
         Dim other = MakeFile(root, "win/Prefetch/c.txt")
         WithMainWindow(
@@ -156,6 +160,9 @@ Public Class ScanTests
                 Assert.Equal({"Cleaning completed successfully!" & vbCr & "Deleted: 4 items (2 MB)"}, modals.Seen)
             End Sub)
         Assert.All(temps.Concat(prefetch), Sub(f) Assert.False(File.Exists(f)))
+        ' A row that deletes all takes the subfolders that its files leave empty, not the place itself.
+        Assert.False(Directory.Exists(Path.Combine(root, "win", "Temp", "sub")))
+        Assert.True(Directory.Exists(Path.Combine(root, "win", "Temp")))
         Assert.True(File.Exists(other))
     End Sub
 

@@ -116,11 +116,13 @@ Public Class Form1
     End Sub
     '---------------------------------------
     Private Sub Slow_Scan()
-        ListView2.Items.Clear()
+        ' This runs on its own thread, so each change to a control is made on the window's thread,
+        ' through On_Window or Set_Value.
+        On_Window(Me, New MethodInvoker(AddressOf ListView2.Items.Clear))
         icontmp = 0
         items_count = 0
         items_found = 0
-        PB.Maximum = 0
+        Set_Value(PB, "Maximum", 0)
         Dim device As ListViewItem
         Dim folder As String
         Dim file As String
@@ -129,7 +131,7 @@ Public Class Form1
         For Each device In ListView1.CheckedItems
             ' The maximum is the total of top-level folders over all checked drives, matching one
             ' PerformStep per folder below.
-            PB.Maximum = PB.Maximum + (My.Computer.FileSystem.GetDirectories(device.SubItems(4).Text).Count)
+            Set_Value(PB, "Maximum", PB.Maximum + (My.Computer.FileSystem.GetDirectories(device.SubItems(4).Text).Count))
         Next
         ' One suffix per line. A file matches when its full path ends with a suffix, compared
         ' case-sensitively.
@@ -137,21 +139,21 @@ Public Class Form1
         ' From here on a failing statement is skipped and the scan carries on.
         On Error Resume Next
         For Each device In ListView1.CheckedItems
-            KryptonLabel2.Text = scan_txts(1) & " " & device.Text
-            KryptonLabel2.Refresh()
+            Set_Value(KryptonLabel2, "Text", scan_txts(1) & " " & device.Text)
+            On_Window(Me, New MethodInvoker(AddressOf KryptonLabel2.Refresh))
             For Each folder In My.Computer.FileSystem.GetDirectories(device.SubItems(4).Text)
-                KryptonLabel3.Text = scan_txts(2) & " " & folder
-                KryptonLabel3.Refresh()
-                For Each file In My.Computer.FileSystem.GetFiles(folder, FileIO.SearchOption.SearchAllSubDirectories)
+                Set_Value(KryptonLabel3, "Text", scan_txts(2) & " " & folder)
+                On_Window(Me, New MethodInvoker(AddressOf KryptonLabel3.Refresh))
+                For Each file In Readable_Files(folder, FileIO.SearchOption.SearchAllSubDirectories, "*.*")
                     ' Under Mono, On Error Resume Next also catches the abort of Stop Scan, again and
                     ' again, so the scan ends here by itself.
                     If (Thread.CurrentThread.ThreadState And ThreadState.AbortRequested) <> 0 Then Exit Sub
                     For Each ex1 In files_to_be_deleted
                         If file.EndsWith(ex1) = True Then
-                            Add_Item(file)
+                            On_Window(Me, New Action(Of Object)(AddressOf Add_Item), file)
                             items_found = items_found + 1
-                            KryptonLabel9.Text = scan_txts(3) & " " & items_found
-                            KryptonLabel9.Refresh()
+                            Set_Value(KryptonLabel9, "Text", scan_txts(3) & " " & items_found)
+                            On_Window(Me, New MethodInvoker(AddressOf KryptonLabel9.Refresh))
                             ' Stops at the first matching suffix, so a file matched by several
                             ' suffixes is listed and counted once.
                             Exit For
@@ -160,17 +162,35 @@ Public Class Form1
                     ' Counts every file examined, whether it matched or not.
                     items_count = items_count + 1
                 Next
-                PB.PerformStep()
+                On_Window(Me, New MethodInvoker(AddressOf PB.PerformStep))
             Next
         Next
-        Cursor = Cursors.Arrow
-        KryptonButton1.Text = scan_modes(2)
-        ScanPanel.Visible = False
-        StartPanel.Visible = False
-        ResultsPanel.Visible = True
-        ListView2.Visible = True
-        ListView3.Visible = False
+        Set_Value(Me, "Cursor", Cursors.Arrow)
+        Set_Value(KryptonButton1, "Text", scan_modes(2))
+        Set_Value(ScanPanel, "Visible", False)
+        Set_Value(StartPanel, "Visible", False)
+        Set_Value(ResultsPanel, "Visible", True)
+        Set_Value(ListView2, "Visible", True)
+        Set_Value(ListView3, "Visible", False)
     End Sub
+    '---------------------------------------
+    Private Function Readable_Files(ByVal folder As String, ByVal search As FileIO.SearchOption, ByVal pattern As String) As List(Of String)
+        ' The files that GetFiles gives, but a subfolder that cannot be read is left out by itself
+        ' instead of failing the whole search.
+        Dim found As New List(Of String)
+        ' A deep scan that is being stopped ends its search here, as in Slow_Scan.
+        If (Thread.CurrentThread.ThreadState And ThreadState.AbortRequested) <> 0 Then Return found
+        Try
+            found.AddRange(My.Computer.FileSystem.GetFiles(folder, FileIO.SearchOption.SearchTopLevelOnly, pattern))
+            If search = FileIO.SearchOption.SearchAllSubDirectories Then
+                For Each subfolder As String In My.Computer.FileSystem.GetDirectories(folder)
+                    found.AddRange(Readable_Files(subfolder, search, pattern))
+                Next
+            End If
+        Catch
+        End Try
+        Return found
+    End Function
     '---------------------------------------
     Private Sub Add_Item(ByVal file1 As Object)
         Dim file1_info As IO.FileInfo
@@ -316,7 +336,7 @@ Public Class Form1
 
         Application.DoEvents()
         Dim cache_file As String
-        For Each cache_file In My.Computer.FileSystem.GetFiles(Dir_Name, Search_Opt, Extens)
+        For Each cache_file In Readable_Files(Dir_Name, Search_Opt, Extens)
             items_count = items_count + 1
             KryptonLabel9.Text = scan_txts(3) & " " & items_count
             KryptonLabel9.Refresh()
@@ -327,7 +347,7 @@ Public Class Form1
             len = len + fest.Length
             cnt = cnt + 1
         Next
-        If cnt > 1 Then
+        If cnt > 0 Then
 
             Dim itmx As ListViewItem
             itmx = ListView3.Items.Add(Display_Name, List_Icon)
@@ -368,6 +388,7 @@ Public Class Form1
         PB.Value = 0
         If ListView1.CheckedItems.Count = 0 And KryptonCheckBox2.Checked = False Then
             KryptonMessageBox.Show("Please, check at least one drive to scan for temporary files.", "Gartalin Ultimate Cleaner", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+            If KryptonButton1.Text = scan_modes(1) Then Exit Sub
         End If
         If KryptonButton1.Text = scan_modes(1) Then
             KryptonLabel2.Text = scan_txts(1)
@@ -733,6 +754,8 @@ Check_Lang:
                     If Recycle_Items = True Then Module1.Recycle1(files_to_recycle.SubItems(3).Text)
                     If Recycle_Items = False Then System.IO.File.Delete(files_to_recycle.SubItems(3).Text)
                 Catch
+                    ' The file is still there: its row stays and it is not counted.
+                    Continue For
                 End Try
 
                 ' The KB column divided by 1024 gives MB. Example: rows of 512 and 1536 KB add up
@@ -760,7 +783,7 @@ Check_Lang:
                 Dim file_ As String
                 ' The folder is enumerated again with the stored option and pattern, so files
                 ' created after the scan are included too.
-                For Each file_ In My.Computer.FileSystem.GetFiles(files_to_recycle.SubItems(3).Text, files_to_recycle.SubItems(5).Text, files_to_recycle.SubItems(6).Text)
+                For Each file_ In Readable_Files(files_to_recycle.SubItems(3).Text, files_to_recycle.SubItems(5).Text, files_to_recycle.SubItems(6).Text)
                     Try
                         If Recycle_Items = True Then Module1.Recycle1(file_)
                         If Recycle_Items = False Then System.IO.File.Delete(file_)
@@ -771,10 +794,11 @@ Check_Lang:
                 If files_to_recycle.SubItems(4).Text = "all" Then
                     Dim dirs_ As String
                     For Each dirs_ In My.Computer.FileSystem.GetDirectories(files_to_recycle.SubItems(3).Text, FileIO.SearchOption.SearchTopLevelOnly, "*.*")
-                        If My.Computer.FileSystem.GetDriveInfo(dirs_).TotalSize = 0 Then
+                        ' A subfolder goes, with its own empty subfolders, once no file is left in it.
+                        If Readable_Files(dirs_, FileIO.SearchOption.SearchAllSubDirectories, "*.*").Count = 0 Then
                             Try
                                 If Recycle_Items = True Then Module1.Recycle1(dirs_)
-                                If Recycle_Items = False Then System.IO.Directory.Delete(dirs_)
+                                If Recycle_Items = False Then System.IO.Directory.Delete(dirs_, True)
                             Catch
                             End Try
                         End If

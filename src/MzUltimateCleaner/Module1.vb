@@ -43,6 +43,21 @@ Module Module1
 
 #End Region 'Recycle Bin
 
+    ''' <summary>
+    ''' Runs the work on the thread that made the control, and waits for it: the scans run on a thread
+    ''' of their own. Once that thread is being stopped nothing more is handed on, since the window may
+    ''' be closing and would never run it.
+    ''' </summary>
+    Public Function On_Window(ByVal target As Control, ByVal work As [Delegate], ByVal ParamArray args() As Object) As Object
+        If (Threading.Thread.CurrentThread.ThreadState And Threading.ThreadState.AbortRequested) = 0 Then Return target.Invoke(work, args)
+        Return Nothing
+    End Function
+
+    ''' <summary>Sets a property of a control through On_Window.</summary>
+    Public Sub Set_Value(ByVal target As Control, ByVal name As String, ByVal value As Object)
+        On_Window(target, New Func(Of Object, String, CallType, Object(), Object)(AddressOf CallByName), target, name, CallType.Let, New Object() {value})
+    End Sub
+
 
 End Module
 End Namespace
