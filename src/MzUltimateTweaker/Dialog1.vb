@@ -73,7 +73,7 @@ Public Class Dialog1
         End Try
 
         Using sw As StreamWriter = File.CreateText(My.Computer.FileSystem.CurrentDirectory + "\ftofind.mzc")
-            For i As Integer = 1 To KryptonListBox1.Items.Count - 1
+            For i As Integer = 0 To KryptonListBox1.Items.Count - 1
                 sw.WriteLine(KryptonListBox1.Items(i))
             Next
         End Using

@@ -25,23 +25,29 @@ Public Class Dialog2
     End Sub
     Private Sub MozillaHistory()
         Try
-            ' There is no per-file Try here, so the first file that fails to delete ends the loop.
+            ' The inner Try lets a file that fails to delete be skipped without stopping the rest.
             For Each file As String In My.Computer.FileSystem.GetFiles(applicationData & "\Mozilla", FileIO.SearchOption.SearchAllSubDirectories, "history.dat")
-                FileIO.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                Try
+                    FileIO.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                Catch : End Try
             Next
         Catch : End Try
     End Sub
     Private Sub MozillaForm()
         Try
             For Each file As String In My.Computer.FileSystem.GetFiles(applicationData & "\Mozilla", FileIO.SearchOption.SearchAllSubDirectories, "formhistory")
-                FileIO.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                Try
+                    FileIO.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                Catch : End Try
             Next
         Catch : End Try
     End Sub
     Private Sub MozillaCookies()
         Try
             For Each file As String In My.Computer.FileSystem.GetFiles(applicationData & "\Mozilla", FileIO.SearchOption.SearchAllSubDirectories, "cookies")
-                FileIO.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                Try
+                    FileIO.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                Catch : End Try
             Next
         Catch : End Try
     End Sub

@@ -261,6 +261,7 @@ Public Class Form1
             Next
             If counter = 0 Then
                 MsgBox("Please select at least one disk to scan for junk files.", MsgBoxStyle.Critical, "Gartalin Ultimate Cleaner")
+                KryptonButton1.Text = "Start Scan"
                 Exit Sub
             End If
             ProgressBar1.Value = 0
@@ -393,13 +394,15 @@ Public Class Form1
         ' of them.
         Dim receptors() As String = File.ReadAllLines(My.Computer.FileSystem.CurrentDirectory + "\ftofind.mzc")
         Dim counter41 As Integer = 0
-        Cursor = Cursors.AppStarting
+        ' This runs on its own thread, so each change to a control is made on the window's thread,
+        ' through On_Window or Set_Value.
+        Set_Value(Me, "Cursor", Cursors.AppStarting)
         For Each item As ListViewItem In ListView2.Items
             If item.Checked Then
                 Dim var2 = item.Text
                 ' Rows start with "(C:\) ", so the first five characters give "(C:\)".
                 Dim disk = var2.Remove(5)
-                KryptonLabel1.Text = "Gartalin Ultimate Cleaner is now scanning drive: " & disk
+                Set_Value(KryptonLabel1, "Text", "Gartalin Ultimate Cleaner is now scanning drive: " & disk)
                 For Each foldr As String In My.Computer.FileSystem.GetDirectories(item.SubItems(4).Text, FileIO.SearchOption.SearchTopLevelOnly)
                     ' Top-level folders whose path ends with one of these names are not searched,
                     ' but they still advance the progress bar.
@@ -408,44 +411,44 @@ Public Class Form1
                     Or foldr.EndsWith("system32\catroot2") Or foldr.EndsWith("Application Data\Microsoft") Or foldr.EndsWith("winsxs") Or foldr.EndsWith("MSOCache") Then
                     Else
                         For Each file As String In My.Computer.FileSystem.GetFiles(foldr, FileIO.SearchOption.SearchAllSubDirectories, "*.*")
-                            KryptonLabel3.Text = file
+                            Set_Value(KryptonLabel3, "Text", file)
                             For Each receptor As String In receptors
                                 If file.EndsWith(receptor) Then
                                     Dim uz As FileInfo = My.Computer.FileSystem.GetFileInfo(file)
                                     ' One image is added per listed file, so counter41 stays equal
                                     ' to that file's image index.
-                                    Icons.Extract(Me.ImageList2, file)
-                                    Dim item3 As ListViewItem = Me.ListView3.Items.Add(uz.Name, counter41)
+                                    On_Window(Me, New Action(Of ImageList, String)(AddressOf Icons.Extract), Me.ImageList2, file)
+                                    Dim item3 As ListViewItem = On_Window(Me, New Func(Of String, Integer, ListViewItem)(AddressOf Me.ListView3.Items.Add), uz.Name, counter41)
                                     ' Files under 1024 bytes show 1 KB. For example, 500 bytes
                                     ' gives 0 and shows "1", and 3000 bytes shows 2.
                                     If Int(uz.Length / 1024) <= 0.99 Then
-                                        item3.SubItems.Add("1")
+                                        On_Window(Me, New Func(Of String, ListViewItem.ListViewSubItem)(AddressOf item3.SubItems.Add), "1")
                                     Else
-                                        item3.SubItems.Add(Int(uz.Length / 1024))
+                                        On_Window(Me, New Func(Of String, ListViewItem.ListViewSubItem)(AddressOf item3.SubItems.Add), CStr(Int(uz.Length / 1024)))
                                     End If
-                                    item3.SubItems.Add(uz.Directory.FullName)
+                                    On_Window(Me, New Func(Of String, ListViewItem.ListViewSubItem)(AddressOf item3.SubItems.Add), uz.Directory.FullName)
                                     ' Delete__ reads the full path from this fourth column.
-                                    item3.SubItems.Add(file)
+                                    On_Window(Me, New Func(Of String, ListViewItem.ListViewSubItem)(AddressOf item3.SubItems.Add), file)
                                     counter41 = counter41 + 1
                                 End If
                             Next
                         Next
 
                     End If
-10:                 ProgressBar1.PerformStep()
+10:                 On_Window(Me, New MethodInvoker(AddressOf ProgressBar1.PerformStep))
                     Application.DoEvents()
                 Next
 
             End If
         Next
-        KryptonPanel1.Visible = False
-        KryptonPanel3.Visible = False
-        KryptonPanel4.Visible = True
-        KryptonPanel5.Visible = False
-        KryptonPanel2.BringToFront()
-        Me.ListView3.EndUpdate()
-        Cursor = Cursors.Arrow
-        Me.KryptonButton1.Text = "New Scan"
+        Set_Value(KryptonPanel1, "Visible", False)
+        Set_Value(KryptonPanel3, "Visible", False)
+        Set_Value(KryptonPanel4, "Visible", True)
+        Set_Value(KryptonPanel5, "Visible", False)
+        On_Window(Me, New MethodInvoker(AddressOf KryptonPanel2.BringToFront))
+        On_Window(Me, New MethodInvoker(AddressOf Me.ListView3.EndUpdate))
+        Set_Value(Me, "Cursor", Cursors.Arrow)
+        Set_Value(Me.KryptonButton1, "Text", "New Scan")
 
     End Sub
 
@@ -461,7 +464,7 @@ Public Class Form1
         If filesorfold = "fold" Then
             Try
                 For Each foldr As String In My.Computer.FileSystem.GetDirectories(path, FileIO.SearchOption.SearchTopLevelOnly, extension)
-                    Dim siz As Integer = Int(My.Computer.FileSystem.GetDirectoryInfo(foldr).GetFiles.Length / 1024)
+                    Dim siz As Integer = Int(My.Computer.FileSystem.GetDirectoryInfo(foldr).GetFiles.Sum(Function(f) f.Length) / 1024)
                     If siz = 0 Then
                         siz = 1
                     End If
@@ -503,9 +506,9 @@ Public Class Form1
             item.SubItems.Add(counter)
             item.SubItems.Add(foundsize)
             item.SubItems.Add(path)
-            ' Column 4 chooses the delete mode in Button4_Delete. "KB*.*" rows always get "1",
-            ' whatever filesorfold is. Only "$*.*" rows reach "2", and everything else gets 0.
-            If extension = "KB*.*" Then
+            ' Column 4 chooses the delete mode in Button4_Delete: "KB*.*" file rows get "1", folder
+            ' rows ("$*.*" or "KB*.*") get "2", and everything else gets 0.
+            If extension = "KB*.*" And filesorfold <> "fold" Then
                 item.SubItems.Add("1")
             ElseIf extension = "$*.*" Or extension = "KB*.*" Then
                 item.SubItems.Add("2")
@@ -524,7 +527,7 @@ Public Class Form1
             For Each directoryToDelete As String In My.Computer.FileSystem.GetDirectories(path, 2, extension)
                 Try
                     If recycle = False Then
-                        Directory.Delete(directoryToDelete)
+                        Directory.Delete(directoryToDelete, True)
                     Else
                         Recycle1(directoryToDelete)
                     End If
