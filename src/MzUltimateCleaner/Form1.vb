@@ -145,9 +145,8 @@ Public Class Form1
                 Set_Value(KryptonLabel3, "Text", scan_txts(2) & " " & folder)
                 On_Window(Me, New MethodInvoker(AddressOf KryptonLabel3.Refresh))
                 For Each file In Readable_Files(folder, FileIO.SearchOption.SearchAllSubDirectories, "*.*")
-                    ' Under Mono, On Error Resume Next also catches the abort of Stop Scan, again and
-                    ' again, so the scan ends here by itself.
-                    If (Thread.CurrentThread.ThreadState And ThreadState.AbortRequested) <> 0 Then Exit Sub
+                    ' A scan that is being stopped ends here by itself (see Stopping).
+                    If Stopping() Then Exit Sub
                     For Each ex1 In files_to_be_deleted
                         If file.EndsWith(ex1) = True Then
                             On_Window(Me, New Action(Of Object)(AddressOf Add_Item), file)
@@ -179,7 +178,7 @@ Public Class Form1
         ' instead of failing the whole search.
         Dim found As New List(Of String)
         ' A deep scan that is being stopped ends its search here, as in Slow_Scan.
-        If (Thread.CurrentThread.ThreadState And ThreadState.AbortRequested) <> 0 Then Return found
+        If Stopping() Then Return found
         Try
             found.AddRange(My.Computer.FileSystem.GetFiles(folder, FileIO.SearchOption.SearchTopLevelOnly, pattern))
             If search = FileIO.SearchOption.SearchAllSubDirectories Then

@@ -49,8 +49,16 @@ Module Module1
     ''' be closing and would never run it.
     ''' </summary>
     Public Function On_Window(ByVal target As Control, ByVal work As [Delegate], ByVal ParamArray args() As Object) As Object
-        If (Threading.Thread.CurrentThread.ThreadState And Threading.ThreadState.AbortRequested) = 0 Then Return target.Invoke(work, args)
+        If Not Stopping() Then Return target.Invoke(work, args)
         Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' True on a scan's thread once Stop Scan or closing has aborted it. Under Mono, On Error Resume
+    ''' Next catches the abort again and again, so the scan has to look for itself.
+    ''' </summary>
+    Public Function Stopping() As Boolean
+        Return (Threading.Thread.CurrentThread.ThreadState And Threading.ThreadState.AbortRequested) <> 0
     End Function
 
     ''' <summary>Sets a property of a control through On_Window.</summary>
