@@ -18,7 +18,7 @@ Public Class Form1
   "ExtractIconA" (ByVal hInst As IntPtr, ByVal lpszExeFileName _
   As String, ByVal nIconIndex As Integer) As IntPtr
     Dim Thr As Thread
-    Dim icontmp As Integer
+    Dim icon_index As Integer
     Dim items_count As Double
     Dim items_found As Double
 
@@ -97,16 +97,15 @@ Public Class Form1
         Dim itmx As ListViewItem
         For Each d In My.Computer.FileSystem.Drives
             If d.DriveType = DriveType.Fixed Then
-                Dim free_space As Integer
-                ' This holds the used percentage, not the free one; the free column shows 100
-                ' minus it. Example: 100 GB total and 25.4 GB free gives Int(74.6) = 74, so the
-                ' column shows 26%.
-                free_space = Int(((d.TotalSize - d.TotalFreeSpace) / d.TotalSize) * 100)
+                Dim used_space As Integer
+                ' This holds the used percentage; the free column shows 100 minus it. Example: 100
+                ' GB total and 25.4 GB free gives Int(74.6) = 74, so the column shows 26%.
+                used_space = Int(((d.TotalSize - d.TotalFreeSpace) / d.TotalSize) * 100)
                 itmx = ListView1.Items.Add("(" & d.Name & ") " & d.VolumeLabel, 0)
                 ' Bytes become whole MB by dividing by 1024 twice and truncating. Example:
                 ' 500,107,862,016 bytes shows as 476940 MB.
                 itmx.SubItems.Add(Int(d.TotalSize / 1024 / 1024) & " " & "MB")
-                itmx.SubItems.Add(Int(d.TotalFreeSpace / 1024 / 1024) & " " & "MB (" & 100 - free_space & "%)")
+                itmx.SubItems.Add(Int(d.TotalFreeSpace / 1024 / 1024) & " " & "MB (" & 100 - used_space & "%)")
                 itmx.SubItems.Add(d.DriveFormat)
                 ' ListView1 has only four columns, so this path is stored but not displayed.
                 itmx.SubItems.Add(d.Name)
@@ -119,15 +118,15 @@ Public Class Form1
         ' This runs on its own thread, so each change to a control is made on the window's thread,
         ' through On_Window or Set_Value.
         On_Window(Me, New MethodInvoker(AddressOf ListView2.Items.Clear))
-        icontmp = 0
+        icon_index = 0
         items_count = 0
         items_found = 0
         Set_Value(PB, "Maximum", 0)
         Dim device As ListViewItem
         Dim folder As String
         Dim file As String
-        Dim files_to_be_deleted() As String
-        Dim ex1 As String
+        Dim suffixes() As String
+        Dim suffix As String
         For Each device In ListView1.CheckedItems
             ' The maximum is the total of top-level folders over all checked drives, matching one
             ' PerformStep per folder below.
@@ -135,7 +134,7 @@ Public Class Form1
         Next
         ' One suffix per line. A file matches when its full path ends with a suffix, compared
         ' case-sensitively.
-        files_to_be_deleted = System.IO.File.ReadAllLines(Application.StartupPath & "\ftofind.mzc")
+        suffixes = System.IO.File.ReadAllLines(Application.StartupPath & "\ftofind.mzc")
         ' From here on a failing statement is skipped and the scan carries on.
         On Error Resume Next
         For Each device In ListView1.CheckedItems
@@ -147,8 +146,8 @@ Public Class Form1
                 For Each file In Readable_Files(folder, FileIO.SearchOption.SearchAllSubDirectories, "*.*")
                     ' A scan that is being stopped ends here by itself (see Stopping).
                     If Stopping() Then Exit Sub
-                    For Each ex1 In files_to_be_deleted
-                        If file.EndsWith(ex1) = True Then
+                    For Each suffix In suffixes
+                        If file.EndsWith(suffix) = True Then
                             On_Window(Me, New Action(Of Object)(AddressOf Add_Item), file)
                             items_found = items_found + 1
                             Set_Value(KryptonLabel9, "Text", scan_txts(3) & " " & items_found)
@@ -196,7 +195,7 @@ Public Class Form1
         file1_info = My.Computer.FileSystem.GetFileInfo(file1)
         Icons.Extract(ImageList1, file1)
         Dim itmx As ListViewItem
-        itmx = ListView2.Items.Add(file1_info.Name, icontmp)
+        itmx = ListView2.Items.Add(file1_info.Name, icon_index)
         ' A zero-byte file shows as 1. Larger files show truncated KB, so 5,000 bytes shows 4 and
         ' 700 bytes shows 0. The delete handler divides this column by 1024 to total MB.
         If Int(file1_info.Length) < 1 Then
@@ -207,7 +206,7 @@ Public Class Form1
         itmx.SubItems.Add(file1_info.Directory.FullName)
         ' Hidden fourth column with the full path. The delete handler deletes by this value.
         itmx.SubItems.Add(file1)
-        icontmp = icontmp + 1
+        icon_index = icon_index + 1
     End Sub
     '---------------------------------------
     Private Sub End_Slow_Scan()
@@ -239,7 +238,7 @@ Public Class Form1
         fmain_tmps(2), "*.*", FileIO.SearchOption.SearchAllSubDirectories, _
         1, 0, "all")
 
-        Fast_Scan_Functions(Environment.GetFolderPath(Environment.SpecialFolder.InternetCache).ToString, _
+        Fast_Scan_Functions(Environment.GetFolderPath(Environment.SpecialFolder.InternetCache), _
          fmain_tmps(3), "*.*", FileIO.SearchOption.SearchAllSubDirectories, _
          2, 0, "files")
 
@@ -275,7 +274,7 @@ Public Class Form1
         ' depth, and each one becomes its own row. A missing profiles folder throws, and the Catch
         ' lets the remaining locations still be scanned.
         Try
-            For Each Moz_Dirs In My.Computer.FileSystem.GetDirectories(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData).ToString & "\Mozilla\Firefox\Profiles", FileIO.SearchOption.SearchAllSubDirectories, "Cache")
+            For Each Moz_Dirs In My.Computer.FileSystem.GetDirectories(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\Mozilla\Firefox\Profiles", FileIO.SearchOption.SearchAllSubDirectories, "Cache")
                 Fast_Scan_Functions(Moz_Dirs, _
                 fmain_tmps(10), "*.*", FileIO.SearchOption.SearchAllSubDirectories, _
                 9, 0, "all")
@@ -283,7 +282,7 @@ Public Class Form1
         Catch
         End Try
 
-        Fast_Scan_Functions(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData).ToString & "\Google\Chrome\User Data\Default\Cache", _
+        Fast_Scan_Functions(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\Google\Chrome\User Data\Default\Cache", _
         "Google Chrome" & " " & dlg2_tmps(2), "*.*", FileIO.SearchOption.SearchAllSubDirectories, _
          10, 0, "all")
 
@@ -292,7 +291,7 @@ Public Class Form1
             ' VB string comparison treats Nothing as "", so the default folder is used both when
             ' the key is missing and when the value is empty.
             Opera_Cache = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Opera\Prefs\User Prefs", "Cache Directory4", "")
-            If Opera_Cache = "" Then Opera_Cache = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData).ToString & "\Opera\Cache"
+            If Opera_Cache = "" Then Opera_Cache = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Opera\Cache"
 
             Fast_Scan_Functions(Opera_Cache, _
             "Opera" & " " & dlg2_tmps(2), "*.*", FileIO.SearchOption.SearchAllSubDirectories, _
@@ -300,23 +299,23 @@ Public Class Form1
         Catch
         End Try
 
-        Fast_Scan_Functions(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData).ToString & "\Apple Computer\Safari", _
+        Fast_Scan_Functions(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\Apple Computer\Safari", _
         "Safari" & " " & dlg2_tmps(2), "cache.db", FileIO.SearchOption.SearchAllSubDirectories, _
          17, 0, "files")
 
-        Fast_Scan_Functions(Environment.GetFolderPath(Environment.SpecialFolder.Recent).ToString, _
+        Fast_Scan_Functions(Environment.GetFolderPath(Environment.SpecialFolder.Recent), _
         dlg2_tmps(10), "*.*", FileIO.SearchOption.SearchTopLevelOnly, _
         12, 0, "all")
 
-        Fast_Scan_Functions(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData).ToString & "\Microsoft\Office\Recent", _
+        Fast_Scan_Functions(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Microsoft\Office\Recent", _
         "Office" & " " & dlg2_tmps(3), "*.*", FileIO.SearchOption.SearchTopLevelOnly, _
          13, 0, "all")
 
-        Fast_Scan_Functions(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData).ToString & "\Microsoft\MSN Messenger", _
+        Fast_Scan_Functions(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Microsoft\MSN Messenger", _
         "MSN Messenger" & " " & fmain_tmps(11), "*.sqm", FileIO.SearchOption.SearchTopLevelOnly, _
         14, 0, "files")
 
-        Fast_Scan_Functions(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData).ToString & "\Macromedia\Flash Player\", _
+        Fast_Scan_Functions(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\Macromedia\Flash Player\", _
         "Adobe Flash Player" & " " & dlg2_tmps(3), "*.sol", FileIO.SearchOption.SearchAllSubDirectories, _
           15, 0, "files")
 
@@ -340,10 +339,10 @@ Public Class Form1
             KryptonLabel9.Text = scan_txts(3) & " " & items_count
             KryptonLabel9.Refresh()
             Application.DoEvents()
-            Dim fest As IO.FileInfo
-            fest = My.Computer.FileSystem.GetFileInfo(cache_file)
+            Dim cache_file_info As IO.FileInfo
+            cache_file_info = My.Computer.FileSystem.GetFileInfo(cache_file)
             ' len is the total size in bytes and cnt the number of files matched in this location.
-            len = len + fest.Length
+            len = len + cache_file_info.Length
             cnt = cnt + 1
         Next
         If cnt > 0 Then
