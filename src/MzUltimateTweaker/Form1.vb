@@ -20,30 +20,25 @@ Public Class Form1
     Dim Icons As New ExtractIcons
 
     Private Sub WindowsTemp()
-        Dim Path4 As String = systemroot + "Windows\Temp"
-        Searching(Path4, "*.*", 0, "Windows Temporary Files", 0, 3, "all")
+        Searching(systemroot + "Windows\Temp", "*.*", 0, "Windows Temporary Files", 0, FileIO.SearchOption.SearchAllSubDirectories, "all")
     End Sub
 
     Private Sub CurrentUser_XP()
-        Dim pathC2 As String = My.Computer.FileSystem.SpecialDirectories.Temp
-        Searching(pathC2, "*.*", 0, "User Temporary Files", 1, 3, "all")
+        Searching(My.Computer.FileSystem.SpecialDirectories.Temp, "*.*", 0, "User Temporary Files", 1, FileIO.SearchOption.SearchAllSubDirectories, "all")
     End Sub
     Private Sub InternetTemp()
-        Dim pathC3 As String = Environment.GetFolderPath(Environment.SpecialFolder.InternetCache)
-        Searching(pathC3, "*.*", 0, "Internet Explorer Temporary Files", 2, 3, "all")
+        Searching(Environment.GetFolderPath(Environment.SpecialFolder.InternetCache), "*.*", 0, "Internet Explorer Temporary Files", 2, FileIO.SearchOption.SearchAllSubDirectories, "all")
     End Sub
     Private Sub Office()
-        Dim pathO As String
-        pathO = systemroot + "MSOCache"
-        Searching(pathO, "*.*", 1, "Office Installation Files", 3, 3, "all")
+        Searching(systemroot + "MSOCache", "*.*", 1, "Office Installation Files", 3, FileIO.SearchOption.SearchAllSubDirectories, "all")
     End Sub
 
     Private Sub Prefetch()
-        Searching(systemroot + "Windows\Prefetch", "*.*", 1, "Prefetch Files", 4, 3, "all")
+        Searching(systemroot + "Windows\Prefetch", "*.*", 1, "Prefetch Files", 4, FileIO.SearchOption.SearchAllSubDirectories, "all")
     End Sub
 
     Private Sub CleanLogs()
-        Searching(systemroot + "Windows", "KB*.*", 1, "Windows Update Log Files", 5, 2, "all")
+        Searching(systemroot + "Windows", "KB*.*", 1, "Windows Update Log Files", 5, FileIO.SearchOption.SearchTopLevelOnly, "all")
     End Sub
 
     ''' <summary>
@@ -51,31 +46,29 @@ Public Class Form1
     ''' </summary>
     Private Sub Hotfixes()
         Try
-            Searching(systemroot + "Windows", "$*.*", 1, "Windows Update Backups", 6, 2, "fold")
+            Searching(systemroot + "Windows", "$*.*", 1, "Windows Update Backups", 6, FileIO.SearchOption.SearchTopLevelOnly, "fold")
         Catch
         End Try
         Try
-            Searching(systemroot + "Windows", "KB*.*", 1, "Windows Update Backups", 6, 2, "fold")
+            Searching(systemroot + "Windows", "KB*.*", 1, "Windows Update Backups", 6, FileIO.SearchOption.SearchTopLevelOnly, "fold")
         Catch
         End Try
     End Sub
 
     Private Sub Dump()
-        Searching(systemroot + "Windows\minidump", "*.*", 1, "Windows Dump Files", 7, 3, "all")
+        Searching(systemroot + "Windows\minidump", "*.*", 1, "Windows Dump Files", 7, FileIO.SearchOption.SearchAllSubDirectories, "all")
     End Sub
 
     Private Sub Installations()
-        Searching(systemroot + "Windows\Downloaded Installations", "*.*", 1, "Downloaded Installations", 8, 3, "all")
+        Searching(systemroot + "Windows\Downloaded Installations", "*.*", 1, "Downloaded Installations", 8, FileIO.SearchOption.SearchAllSubDirectories, "all")
     End Sub
 
     Private Sub MozillCache()
-        Dim mozPath As String
         Try
             ' Every folder named "Cache" under the profiles becomes its own row. A missing Firefox
             ' folder throws and is ignored.
             For Each sFolder In My.Computer.FileSystem.GetDirectories(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) + "\Mozilla\Firefox\Profiles", FileIO.SearchOption.SearchAllSubDirectories, "Cache")
-                mozPath = sFolder
-                Searching(mozPath, "*.*", 0, "Mozilla Firefox Temporary Files", 9, 3, "all")
+                Searching(sFolder, "*.*", 0, "Mozilla Firefox Temporary Files", 9, FileIO.SearchOption.SearchAllSubDirectories, "all")
             Next
         Catch
         End Try
@@ -100,10 +93,10 @@ Public Class Form1
             ' options.mzc is re-read before every delete, so changes made in Options apply without
             ' a restart. A missing file, or text with neither keyword, means the recycle bin.
             ' "true" wins when both appear.
-            Dim var = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.CurrentDirectory + "\options.mzc")
-            If var.Contains("true") Then
+            Dim options = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.CurrentDirectory + "\options.mzc")
+            If options.Contains("true") Then
                 recycle = True
-            ElseIf var.Contains("false") Then
+            ElseIf options.Contains("false") Then
                 recycle = False
             Else
                 recycle = True
@@ -116,12 +109,12 @@ Public Class Form1
         For Each items As ListViewItem In ListView1.Items
             If items.Checked Then
                 If items.SubItems(4).Text = "2" Then
-                    Deleting(items.SubItems(3).Text, 2, "folder", "$*.*")
-                    Deleting(items.SubItems(3).Text, 2, "folder", "KB*.*")
+                    Deleting(items.SubItems(3).Text, FileIO.SearchOption.SearchTopLevelOnly, "folder", "$*.*")
+                    Deleting(items.SubItems(3).Text, FileIO.SearchOption.SearchTopLevelOnly, "folder", "KB*.*")
                 ElseIf items.SubItems(4).Text = "1" Then
-                    Deleting(items.SubItems(3).Text, 2, "file", "KB*.*")
+                    Deleting(items.SubItems(3).Text, FileIO.SearchOption.SearchTopLevelOnly, "file", "KB*.*")
                 Else
-                    Deleting(items.SubItems(3).Text, 3, "both", "*.*")
+                    Deleting(items.SubItems(3).Text, FileIO.SearchOption.SearchAllSubDirectories, "both", "*.*")
                     'to kanoume na svinei oti vriskei (de mas endiaferei to path 
                     'me to extension se auto ti periptosi tha zitisoume sin/ypo-fakeloi
                 End If
@@ -143,14 +136,14 @@ Public Class Form1
         Next
     End Sub
 
-    Private Sub Delete__() Handles KryptonButton7.Click
+    Private Sub Button7_Delete() Handles KryptonButton7.Click
         Cursor = Cursors.WaitCursor
 
         Try
-            Dim var = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.CurrentDirectory + "\options.mzc")
-            If var.Contains("true") Then
+            Dim options = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.CurrentDirectory + "\options.mzc")
+            If options.Contains("true") Then
                 recycle = True
-            ElseIf var.Contains("false") Then
+            ElseIf options.Contains("false") Then
                 recycle = False
             Else
                 recycle = True
@@ -178,7 +171,7 @@ Public Class Form1
         Next
         Cursor = Cursors.Default
     End Sub
-#Region "df"
+#Region "Buttons"
 
     Private Sub KryptonButton3_Click() Handles KryptonButton3.Click
         Dialog1.Show()
@@ -189,7 +182,7 @@ Public Class Form1
     End Sub
 
     Private Sub KryptonButton1_Scan() Handles KryptonButton1.Click
-        Dim counter, Digits As Integer
+        Dim counter, folderCount As Integer
         Cursor = Cursors.Arrow
         ' The button caption drives the flow: "Start Scan" scans, "Stop Scan" aborts, and "New
         ' Scan" returns to the disk list. Renaming any of these strings breaks the cycle.
@@ -250,13 +243,13 @@ Public Class Form1
             'den 3erw an einai kala ta checked etsi pia me CHECKED property opote den antelamvanomai na dimilourgisw alli lista apla an einal mesa kati 8a
             'sti mas pei oti exei katatameti kai ti.
             counter = 0
-            ' Column 4 of a disk row holds the drive root from Find_HDD. Digits counts top-level
+            ' Column 4 of a disk row holds the drive root from Find_HDD. folderCount counts top-level
             ' folders on the checked disks, and Scan_HDD steps once per folder. For example, disks
             ' with 12 and 8 folders give Maximum 21.
             For Each item As ListViewItem In ListView2.Items
                 If item.Checked Then
                     counter = counter + 1
-                    Digits = Digits + My.Computer.FileSystem.GetDirectories(item.SubItems(4).Text, FileIO.SearchOption.SearchTopLevelOnly).Count
+                    folderCount = folderCount + My.Computer.FileSystem.GetDirectories(item.SubItems(4).Text, FileIO.SearchOption.SearchTopLevelOnly).Count
                 End If
             Next
             If counter = 0 Then
@@ -265,7 +258,7 @@ Public Class Form1
                 Exit Sub
             End If
             ProgressBar1.Value = 0
-            ProgressBar1.Maximum = Digits + 1
+            ProgressBar1.Maximum = folderCount + 1
             Me.KryptonPanel1.Visible = False
             Me.KryptonPanel3.Visible = False
             Me.KryptonPanel4.Visible = False
@@ -285,21 +278,21 @@ Public Class Form1
         Process.Start("http://www.junkfree.example")
     End Sub
 #End Region
-#Region "f"
+#Region "Scanning"
     Private Sub Find_HDD()
         Dim info As DriveInfo
-        Dim Procentage As Integer
+        Dim usedPercentage As Integer
         Dim Item2 As ListViewItem
 
-        For Each info In My.Computer.FileSystem.Drives '080 Cool Drives Info And Icons
+        For Each info In My.Computer.FileSystem.Drives
             If info.DriveType = DriveType.Fixed Then
                 ' This is the used percentage, and the row shows 100 minus it as free. For
                 ' example, 500000 MB total with 125000 MB free is 75% used, so it shows 25%.
-                Procentage = Int(((info.TotalSize - info.TotalFreeSpace) / info.TotalSize) * 100) 'Step1.2
-                Item2 = ListView2.Items.Add("(" & info.Name & ") " & (info.VolumeLabel), 0) 'Step2 
+                usedPercentage = Int(((info.TotalSize - info.TotalFreeSpace) / info.TotalSize) * 100)
+                Item2 = ListView2.Items.Add("(" & info.Name & ") " & (info.VolumeLabel), 0)
                 ' 1048576 bytes is one MB.
                 Item2.SubItems.Add(Int(info.TotalSize / 1048576))
-                Item2.SubItems.Add(Int(info.TotalFreeSpace / 1048576) & "  (" & 100 - Procentage & "%)")
+                Item2.SubItems.Add(Int(info.TotalFreeSpace / 1048576) & "  (" & 100 - usedPercentage & "%)")
                 Item2.SubItems.Add(info.DriveFormat)
                 Item2.SubItems.Add(info.Name)
                 Item2.Checked = True
@@ -392,16 +385,15 @@ Public Class Form1
         On Error Resume Next
         ' Each line of ftofind.mzc is a suffix. A file is listed when its full path ends with one
         ' of them.
-        Dim receptors() As String = File.ReadAllLines(My.Computer.FileSystem.CurrentDirectory + "\ftofind.mzc")
-        Dim counter41 As Integer = 0
+        Dim suffixes() As String = File.ReadAllLines(My.Computer.FileSystem.CurrentDirectory + "\ftofind.mzc")
+        Dim imageIndex As Integer = 0
         ' This runs on its own thread, so each change to a control is made on the window's thread,
         ' through On_Window or Set_Value.
         Set_Value(Me, "Cursor", Cursors.AppStarting)
         For Each item As ListViewItem In ListView2.Items
             If item.Checked Then
-                Dim var2 = item.Text
                 ' Rows start with "(C:\) ", so the first five characters give "(C:\)".
-                Dim disk = var2.Remove(5)
+                Dim disk = item.Text.Remove(5)
                 Set_Value(KryptonLabel1, "Text", "Gartalin Ultimate Cleaner is now scanning drive: " & disk)
                 For Each foldr As String In My.Computer.FileSystem.GetDirectories(item.SubItems(4).Text, FileIO.SearchOption.SearchTopLevelOnly)
                     ' Top-level folders whose path ends with one of these names are not searched,
@@ -412,30 +404,30 @@ Public Class Form1
                     Else
                         For Each file As String In My.Computer.FileSystem.GetFiles(foldr, FileIO.SearchOption.SearchAllSubDirectories, "*.*")
                             Set_Value(KryptonLabel3, "Text", file)
-                            For Each receptor As String In receptors
-                                If file.EndsWith(receptor) Then
-                                    Dim uz As FileInfo = My.Computer.FileSystem.GetFileInfo(file)
-                                    ' One image is added per listed file, so counter41 stays equal
+                            For Each suffix As String In suffixes
+                                If file.EndsWith(suffix) Then
+                                    Dim fileInfo As FileInfo = My.Computer.FileSystem.GetFileInfo(file)
+                                    ' One image is added per listed file, so imageIndex stays equal
                                     ' to that file's image index.
                                     On_Window(Me, New Action(Of ImageList, String)(AddressOf Icons.Extract), Me.ImageList2, file)
-                                    Dim item3 As ListViewItem = On_Window(Me, New Func(Of String, Integer, ListViewItem)(AddressOf Me.ListView3.Items.Add), uz.Name, counter41)
+                                    Dim item3 As ListViewItem = On_Window(Me, New Func(Of String, Integer, ListViewItem)(AddressOf Me.ListView3.Items.Add), fileInfo.Name, imageIndex)
                                     ' Files under 1024 bytes show 1 KB. For example, 500 bytes
                                     ' gives 0 and shows "1", and 3000 bytes shows 2.
-                                    If Int(uz.Length / 1024) <= 0.99 Then
+                                    If Int(fileInfo.Length / 1024) <= 0.99 Then
                                         On_Window(Me, New Func(Of String, ListViewItem.ListViewSubItem)(AddressOf item3.SubItems.Add), "1")
                                     Else
-                                        On_Window(Me, New Func(Of String, ListViewItem.ListViewSubItem)(AddressOf item3.SubItems.Add), CStr(Int(uz.Length / 1024)))
+                                        On_Window(Me, New Func(Of String, ListViewItem.ListViewSubItem)(AddressOf item3.SubItems.Add), CStr(Int(fileInfo.Length / 1024)))
                                     End If
-                                    On_Window(Me, New Func(Of String, ListViewItem.ListViewSubItem)(AddressOf item3.SubItems.Add), uz.Directory.FullName)
-                                    ' Delete__ reads the full path from this fourth column.
+                                    On_Window(Me, New Func(Of String, ListViewItem.ListViewSubItem)(AddressOf item3.SubItems.Add), fileInfo.Directory.FullName)
+                                    ' Button7_Delete reads the full path from this fourth column.
                                     On_Window(Me, New Func(Of String, ListViewItem.ListViewSubItem)(AddressOf item3.SubItems.Add), file)
-                                    counter41 = counter41 + 1
+                                    imageIndex = imageIndex + 1
                                 End If
                             Next
                         Next
 
                     End If
-10:                 On_Window(Me, New MethodInvoker(AddressOf ProgressBar1.PerformStep))
+                    On_Window(Me, New MethodInvoker(AddressOf ProgressBar1.PerformStep))
                     Application.DoEvents()
                 Next
 
@@ -454,8 +446,7 @@ Public Class Form1
 
     ''' <summary>
     ''' WhichGroup indexes ListView1.Groups (0 is "Safe Cleaning", 1 is "Advance Cleaning").
-    ''' listImage indexes ImageList3. SearchTopOR is passed on as a FileIO.SearchOption, where 2 is
-    ''' top level only and 3 is all subdirectories.
+    ''' listImage indexes ImageList3. SearchTopOR is the FileIO.SearchOption of the file search.
     ''' </summary>
     Private Function Searching(ByVal path, ByVal extension, ByVal WhichGroup, ByVal ListName, _
                                ByVal listImage, ByVal SearchTopOR, ByVal filesorfold)
@@ -494,14 +485,13 @@ Public Class Form1
                         foundsize = foundsize + siz
                         counter += 1
                     End If
-20:
                 Next
             Catch
 
             End Try
 
         End If
-10:     If Not counter = 0 Then
+        If Not counter = 0 Then
             Dim item As ListViewItem = ListView1.Items.Add(ListName, listImage)
             item.SubItems.Add(counter)
             item.SubItems.Add(foundsize)
@@ -523,8 +513,8 @@ Public Class Form1
     Private Sub Deleting(ByVal path, ByVal SearchOpt, ByVal deleteDOF, ByVal extension)
         Cursor = Cursors.WaitCursor
         If deleteDOF = "folder" Then
-            ' 2 is SearchTopLevelOnly, so only folders directly under path are removed.
-            For Each directoryToDelete As String In My.Computer.FileSystem.GetDirectories(path, 2, extension)
+            ' Only folders directly under path are removed.
+            For Each directoryToDelete As String In My.Computer.FileSystem.GetDirectories(path, FileIO.SearchOption.SearchTopLevelOnly, extension)
                 Try
                     If recycle = False Then
                         Directory.Delete(directoryToDelete, True)
@@ -535,7 +525,7 @@ Public Class Form1
                 End Try
             Next
         ElseIf deleteDOF = "file" Then
-            For Each fileforDelete As String In My.Computer.FileSystem.GetFiles(path, 2, extension)
+            For Each fileforDelete As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchTopLevelOnly, extension)
                 If fileforDelete.Contains("WindowsUpdate") Then
                 Else
                     Try
@@ -547,14 +537,13 @@ Public Class Form1
                     Catch
                     End Try
                 End If
-10:
             Next
         Else
             ' Files are removed first so that folders emptied by this pass can go afterwards.
             ' Directory.Delete without the recursive flag throws on a non-empty folder, and the
             ' catch skips it.
             Try
-                For Each fileforDelete2 As String In My.Computer.FileSystem.GetFiles(path, 3, "*.*")
+                For Each fileforDelete2 As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchAllSubDirectories, "*.*")
                     Try
                         ' These are the same exclusions as the file branch of Searching, except
                         ' "Windows Update".
@@ -569,9 +558,8 @@ Public Class Form1
                         End If
                     Catch
                     End Try
-20:
                 Next
-                For Each directoryToDelete As String In My.Computer.FileSystem.GetDirectories(path, 3, "*.*")
+                For Each directoryToDelete As String In My.Computer.FileSystem.GetDirectories(path, FileIO.SearchOption.SearchAllSubDirectories, "*.*")
                     Try
                         If recycle = False Then
                             Directory.Delete(directoryToDelete)
@@ -604,10 +592,10 @@ Public Class Form1
         Find_HDD()
         PictureBox1.Image = ImageList1.Images.Item(1)
         Try
-            Dim var = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.CurrentDirectory + "\options.mzc")
-            If var.Contains("true") Then
+            Dim options = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.CurrentDirectory + "\options.mzc")
+            If options.Contains("true") Then
                 recycle = True
-            ElseIf var.Contains("false") Then
+            ElseIf options.Contains("false") Then
                 recycle = False
             Else
                 recycle = True
