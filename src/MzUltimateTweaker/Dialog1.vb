@@ -13,8 +13,8 @@ Public Class Dialog1
         Try
             ' Each line of ftofind.mzc becomes one list entry; the list box is Sorted, so shown
             ' order is not file order.
-            Dim x() As String = File.ReadAllLines(My.Computer.FileSystem.CurrentDirectory + "\ftofind.mzc") 'arunca in array toate strings din fisier
-            For Each line As String In x
+            Dim extensions() As String = File.ReadAllLines(My.Computer.FileSystem.CurrentDirectory + "\ftofind.mzc") 'arunca in array toate strings din fisier
+            For Each line As String In extensions
                 Me.KryptonListBox1.Items.Add(line) 'le liniste
                 lines += 1
             Next

@@ -6,15 +6,15 @@ Public Class Dialog2
     ByVal pszRootPath As String, _
     ByVal dwFlags As Int32) As Int32
 
-    Dim systemDirectory As String
-    Dim applicationData As String
+    Dim systemRoot As String
+    Dim localApplicationData As String
     'Mozilla Firefox
     Private Sub MozillaTemp()
         Try
             ' Any folder named Cache at any depth under Profiles is matched, but only the files
             ' directly inside it are deleted. The inner Try lets one locked file be skipped
             ' without stopping the rest.
-            For Each folder_ As String In My.Computer.FileSystem.GetDirectories(applicationData & "\Mozilla\Firefox\Profiles", FileIO.SearchOption.SearchAllSubDirectories, "Cache")
+            For Each folder_ As String In My.Computer.FileSystem.GetDirectories(localApplicationData & "\Mozilla\Firefox\Profiles", FileIO.SearchOption.SearchAllSubDirectories, "Cache")
                 For Each file As String In My.Computer.FileSystem.GetFiles(folder_, FileIO.SearchOption.SearchTopLevelOnly, "*.*")
                     Try
                         FileIO.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
@@ -26,7 +26,7 @@ Public Class Dialog2
     Private Sub MozillaHistory()
         Try
             ' The inner Try lets a file that fails to delete be skipped without stopping the rest.
-            For Each file As String In My.Computer.FileSystem.GetFiles(applicationData & "\Mozilla", FileIO.SearchOption.SearchAllSubDirectories, "history.dat")
+            For Each file As String In My.Computer.FileSystem.GetFiles(localApplicationData & "\Mozilla", FileIO.SearchOption.SearchAllSubDirectories, "history.dat")
                 Try
                     FileIO.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
                 Catch : End Try
@@ -35,7 +35,7 @@ Public Class Dialog2
     End Sub
     Private Sub MozillaForm()
         Try
-            For Each file As String In My.Computer.FileSystem.GetFiles(applicationData & "\Mozilla", FileIO.SearchOption.SearchAllSubDirectories, "formhistory")
+            For Each file As String In My.Computer.FileSystem.GetFiles(localApplicationData & "\Mozilla", FileIO.SearchOption.SearchAllSubDirectories, "formhistory")
                 Try
                     FileIO.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
                 Catch : End Try
@@ -44,7 +44,7 @@ Public Class Dialog2
     End Sub
     Private Sub MozillaCookies()
         Try
-            For Each file As String In My.Computer.FileSystem.GetFiles(applicationData & "\Mozilla", FileIO.SearchOption.SearchAllSubDirectories, "cookies")
+            For Each file As String In My.Computer.FileSystem.GetFiles(localApplicationData & "\Mozilla", FileIO.SearchOption.SearchAllSubDirectories, "cookies")
                 Try
                     FileIO.FileSystem.DeleteFile(file, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
                 Catch : End Try
@@ -99,8 +99,8 @@ Public Class Dialog2
         ListView1.BringToFront()
         ' Left(…, 3) keeps only the drive root, e.g. "C:\Windows\system32" becomes "C:\"; where there is
         ' no system folder (Mono) it gives "".
-        systemDirectory = Strings.Left(Environment.GetFolderPath(Environment.SpecialFolder.System), 3)
-        applicationData = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+        systemRoot = Strings.Left(Environment.GetFolderPath(Environment.SpecialFolder.System), 3)
+        localApplicationData = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
     End Sub
     Private Sub KryptonButton1_Click() Handles KryptonButton1.Click
         ' The list covers the labels and progress bar; hiding it uncovers them for the run, and
@@ -216,9 +216,7 @@ Public Class Dialog2
             ProgressBar1.PerformStep()
             ' The handle is 0 and the root path is empty, which applies to the recycle bins of all
             ' drives (Mono cannot hand a Nothing string to a Declare). The return code is not checked.
-            Dim ownerHandle As Integer = Nothing
-            Dim rootPath As String = ""
-            SHEmptyRecycleBin(ownerHandle, rootPath, 1)
+            SHEmptyRecycleBin(0, "", 1)
         End If
 
         If ListView1.Items(12).Checked = True Then
